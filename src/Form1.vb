@@ -1,0 +1,33 @@
+Public Class Form1
+
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+
+        Dim Pass As String
+        Dim EncodedPass As String
+
+        Pass = TextBox1.Text
+
+        Dim sha256Provider As Security.Cryptography.SHA256CryptoServiceProvider
+        Dim Hash() As Byte
+        Dim Result As String
+
+        sha256Provider = New Security.Cryptography.SHA256CryptoServiceProvider()
+
+        ' Non-ASCII characters are encoded as '?' before hashing.
+        Hash = sha256Provider.ComputeHash(System.Text.Encoding.ASCII.GetBytes(Pass))
+        Result = ""
+
+        For Each b As Byte In Hash
+            ' x2 keeps leading zeros, so 32 bytes give 64 lowercase hex characters.
+            Result += b.ToString("x2")
+        Next
+
+
+        EncodedPass = Result
+        TextBox2.Text = EncodedPass
+
+
+    End Sub
+End Class
