@@ -1,0 +1,16 @@
+Public Class Form1Tests
+
+    ' Empty input hashes the empty string; a non-ASCII character is hashed as "?".
+    <Theory>
+    <InlineData("abc", "ba7816bf8f01cfea414140de5dae2223b00361a396177a9cb410ff61f20015ad")>
+    <InlineData("", "e3b0c44298fc1c149afbf4c8996fb92427ae41e4649b934ca495991b7852b855")>
+    <InlineData("é", "8a8de823d5ed3e12746a62ef169bcf372be0ca44f0a1236abc35df05d96928e1")>
+    Public Sub EncodeShowsTheDigestInTheBottomBox(text As String, digest As String)
+        Using form As New Form1()
+            form.Show()
+            form.Controls("TextBox1").Text = text
+            CType(form.Controls("Button1"), Button).PerformClick()
+            Assert.Equal(digest, form.Controls("TextBox2").Text)
+        End Using
+    End Sub
+End Class
