@@ -15,8 +15,9 @@ Public Class Form1
 
         sha256Provider = New Security.Cryptography.SHA256CryptoServiceProvider()
 
-        ' Non-ASCII characters are encoded as '?' before hashing.
-        Hash = sha256Provider.ComputeHash(System.Text.Encoding.ASCII.GetBytes(Pass))
+        ' The text is encoded as UTF-8 before hashing.
+        Hash = sha256Provider.ComputeHash(System.Text.Encoding.UTF8.GetBytes(Pass))
+        sha256Provider.Dispose()
         Result = ""
 
         For Each b As Byte In Hash
