@@ -5,7 +5,6 @@ Public Class Form1
 
 
         Dim Pass As String
-        Dim EncodedPass As String
 
         Pass = TextBox1.Text
 
@@ -26,8 +25,7 @@ Public Class Form1
         Next
 
 
-        EncodedPass = Result
-        TextBox2.Text = EncodedPass
+        TextBox2.Text = Result
 
 
     End Sub
